@@ -239,7 +239,7 @@ Class MainWindow
 
         Select Case idProducto
             Case 0 'No bebida
-                If pGrasa <= 12 AndAlso pGrasaS <= 6 AndAlso pAzucar <= 25 AndAlso pSodio <= 400 AndAlso pCaloria <= 400 Then
+                If pGrasa <= 12 AndAlso pGrasaS <= 6 AndAlso pAzucar <= 20 AndAlso pSodio <= 400 AndAlso pCaloria <= 400 Then
                     esValido = True
                 Else
                     mensaje = MensajeNoBebida(2014, pGrasa, pGrasaS, pSodio, pAzucar, pCaloria)
