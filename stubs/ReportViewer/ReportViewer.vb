@@ -69,5 +69,6 @@ Public Class ReportViewer
     End Sub
 
     Public Sub SetDisplayMode(mode As DisplayMode)
+        ' The grid has no page layout to switch to.
     End Sub
 End Class
