@@ -23,6 +23,14 @@ Public Class ListaProductosTests
     Public Sub ElReporteMuestraLosProductosGuardados()
         ' Form1 reads ListaProductos.xml and Report1.rdlc from the working folder, as Sodas.exe does.
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+
+        ' Before any product is saved there is no list yet: the report opens empty.
+        File.Delete("ListaProductos.xml")
+        Using vacia As New Form1()
+            vacia.Show()
+            Assert.Equal(0, vacia.Controls(0).Controls.OfType(Of DataGridView)().Single().Rows.Count)
+        End Using
+
         Lista().WriteXml("ListaProductos.xml")
 
         Using ventana As New Form1()

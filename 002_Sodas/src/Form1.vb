@@ -7,7 +7,10 @@ Public Class Form1
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim dataSet As Productos.ProductosDataSet = New Productos.ProductosDataSet()
-        dataSet.ReadXml("ListaProductos.xml")
+        ' Until the first product is saved there is no file, and the report is empty.
+        If System.IO.File.Exists("ListaProductos.xml") Then
+            dataSet.ReadXml("ListaProductos.xml")
+        End If
 
         Dim datas As New ReportDataSource()
         ReportViewer1.ProcessingMode = ProcessingMode.Local
