@@ -499,7 +499,6 @@ Class MainWindow
     Private Sub Window_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
         ' Clearing runs first so a pulp selection starts with its hidden fields at "0".
         limpiar()
-        Dim productoViewSource As System.Windows.Data.CollectionViewSource = CType(Me.FindResource("ProductoViewSource"), System.Windows.Data.CollectionViewSource)
         Dim myProductosDataSet As ProductosDataSet = CType(Me.FindResource("ProductosDataSet"), ProductosDataSet)
         ' On the first run there is no file yet, and the list starts empty.
         If System.IO.File.Exists("ListaProductos.xml") Then
@@ -508,7 +507,7 @@ Class MainWindow
         txtProducto.Focus()
     End Sub
 
-    Public Sub Restar()
+    Public Sub MostrarSeleccionado()
         MsgBox(ProductosDataSetDataGrid.SelectedItem.ToString)
     End Sub
 
@@ -585,8 +584,7 @@ Class MainWindow
     End Sub
 
     Private Sub ProductosDataSetDataGrid_MouseDoubleClick(sender As Object, e As System.Windows.Input.MouseButtonEventArgs) Handles ProductosDataSetDataGrid.MouseDoubleClick
-        Dim col = Me.ProductosDataSetDataGrid.CurrentCell
-        If col.IsValid Then
+        If ProductosDataSetDataGrid.CurrentCell.IsValid Then
 
             ' Item(0) holds the name already joined with the portion and unit, so reloading puts
             ' that combined text into txtProducto.
